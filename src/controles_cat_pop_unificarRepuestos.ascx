@@ -1,0 +1,3 @@
+<%@ Control Language="vb" Inherits="samm_componentes.controles_cat_pop_unificarRepuestos" %>
+<%@ Register TagPrefix="uc" Namespace="samm_controles" Assembly="samm_controles" %>
+<uc:controles_general_unificar ID="uni_unificar" runat="server" />
